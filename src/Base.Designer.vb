@@ -313,7 +313,7 @@ Partial Class Base
         'ToolStripStatusLabel3
         '
         Me.ToolStripStatusLabel3.Name = "ToolStripStatusLabel3"
-        Me.ToolStripStatusLabel3.Text = "Hors ligne"
+        Me.ToolStripStatusLabel3.Text = "ToolStripStatusLabel3"
         '
         'RichTextBox1
         '

@@ -892,7 +892,7 @@ Public Class NewProj
 
     ''' <summary>
     ''' Runs every 10 ms from the start (it is enabled in the designer) until Button2_Click stops
-    ''' it. Each tick rebuilds TextBox2 as Documents\VBSCreator\Projects\ followed by TextBox1, so
+    ''' it. Each tick rebuilds TextBox2 as Documents\VBScreator\Projects\ followed by TextBox1, so
     ''' the location follows the name as it is typed and any direct edit to TextBox2 is overwritten
     ''' on the next tick.
     ''' </summary>
@@ -908,11 +908,10 @@ Public Class NewProj
             mdocs = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             ' The relative part ends with a backslash because the concatenation below adds no
             ' separator before the name.
-            code = "\VBSCreator\Projects\"
+            code = "\VBScreator\Projects\"
             url = TextBox1.Text
             ' Example: Documents at D:\Docs and name Project3 give
-            ' D:\Docs\VBSCreator\Projects\Project3. Windows paths ignore letter case, so this
-            ' names the same folder Load probes under VBScreator.
+            ' D:\Docs\VBScreator\Projects\Project3, the same folder Load probes.
             endloc = (mdocs & code & url)
             TextBox2.Text = endloc
         Catch ex As Exception

@@ -6,4 +6,5 @@ cd "$(dirname "$0")/VBScreator.Tests"
 dotnet build -nologo -v q
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 cd bin/Debug/net48
-HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" VBScreator.Tests.dll -noappdomain "$@"
+export HOME=$(mktemp -d) MONO_IOMAP=all
+xvfb-run -a sh -c 'openbox & exec mono "$0" "$@"' "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" VBScreator.Tests.dll -noappdomain "$@"

@@ -1,6 +1,8 @@
 Imports System.Collections.Concurrent
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
+Imports System.Linq
+Imports System.Collections.Generic
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -66,15 +68,69 @@ Public Module Ui
         Return folder
     End Function
 
-    ''' <summary>Shows Base as Banniere leaves it, with a project's editor enabled and empty.</summary>
+    ''' <summary>Shows Base as a new project leaves it: everything enabled, no step, the editor empty.</summary>
     Public Sub ShowBase()
         Forms.Base.Show()
+        For Each item In Forms.Base.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Concat(Forms.Base.ToolStrip1.Items.Cast(Of ToolStripItem)())
+            item.Enabled = True
+        Next
+        For n = 1 To 84
+            Forms.Base.Panel1.Controls("Label" & n).Visible = False
+            Forms.Base.Panel1.Controls("Label" & n).Text = "Text"
+            Forms.Data1.Controls("Label" & n).Text = "Non inscrit"
+        Next
         Forms.Base.Enabled = True
         Forms.Base.RichTextBox1.Enabled = True
         Forms.Base.Panel1.Enabled = True
         Forms.Base.RichTextBox1.Text = ""
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Runs the action and answers the first modal box it opens (a MessageBox, an InputBox, a folder
+    ''' dialog) with the button that gives the result asked for, typing first where asked, or closes
+    ''' it. Returns its caption and the texts it shows, or Nothing when no box opened.
+    ''' </summary>
+    Public Function Answer(action As Action, Optional result As DialogResult = DialogResult.Cancel, Optional typed As String = Nothing) As String
+        Dim seen As String = Nothing
+        Dim watch As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Return
+                                   watch.Stop()
+                                   Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                   seen = box.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(box))) & String.Join(" ", Descendants(box).Where(Function(c) TypeOf c IsNot Button).Select(Function(c) c.Text))
+                                   If typed IsNot Nothing Then Descendants(box).OfType(Of TextBox)().First().Text = typed
+                                   Dim button = Descendants(box).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = result OrElse b.Text = result.ToString())
+                                   If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                               End Sub
+        watch.Start()
+        Try
+            action()
+        Finally
+            watch.Stop()
+        End Try
+        Return seen
+    End Function
+
+    Private Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>
+    ''' Puts a command of this name first on PATH that only writes its arguments and what it reads
+    ''' to a file, and returns that file's path.
+    ''' </summary>
+    Public Function FakeCommand(name As String) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "vbscreator-bin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim record = Path.Combine(folder, name & ".txt")
+        Dim script = Path.Combine(folder, name)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "{ echo ""$@""; cat; } > '" & record & "'" & vbLf)
+        Process.Start("chmod", "+x '" & script & "'").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return record
+    End Function
 
     ''' <summary>Clicks a label as a user does.</summary>
     Public Sub Click(target As Control)
