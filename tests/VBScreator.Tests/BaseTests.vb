@@ -23,3 +23,53 @@ Public Class BaseTests
             End Sub)
     End Sub
 End Class
+
+Public Class ClosingTests
+    Private Shared Sub Setting(name As String, value As String)
+        File.WriteAllText(name, value)
+    End Sub
+
+    <Fact>
+    Public Sub QuitterEndsTheProgramEvenWhenClosingOnlyHides()
+        Run(Sub()
+                FreshFolder()
+                Setting("min.txt", "yes")
+                ShowBase()
+                Forms.data2.Show()
+                Forms.Base.ToolStripMenuItem3.PerformClick()
+                Assert.True(Pump(Function() Application.OpenForms.Count = 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowEndsTheProgramOrHidesItWhenMinIsYes()
+        Run(Sub()
+                FreshFolder()
+                Setting("min.txt", "yes")
+                ShowBase()
+                Forms.data2.Show()
+                Forms.Base.Close()
+                Assert.False(Forms.Base.Visible)
+                Assert.True(Forms.data2.Visible)
+                GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Forms.Base.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+                Assert.True(Forms.Base.Visible)
+                Setting("min.txt", "no")
+                Forms.Base.Close()
+                Assert.True(Pump(Function() Application.OpenForms.Count = 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DebugShowsTheValueFormsBesideBase()
+        Run(Sub()
+                FreshFolder()
+                Setting("debug.txt", "yes")
+                Forms.Base.Dispose()
+                Forms.data2.Hide()
+                Forms.Data1.Hide()
+                ShowBase()
+                Assert.True(Forms.data2.Visible)
+                Assert.True(Forms.Data1.Visible)
+            End Sub)
+    End Sub
+End Class
