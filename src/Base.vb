@@ -13,6 +13,7 @@ Public Class Base
         If File.Exists("debug.txt") AndAlso My.Computer.FileSystem.ReadAllText("debug.txt") = "yes" Then
             data2.Show()
             Data1.Show()
+            DataLoop.Show()
         End If
     End Sub
 
@@ -73,10 +74,12 @@ Public Class Base
         CommentText.Show()
     End Sub
 
-    ''' <summary>
-    ''' A click on a step takes the first occurrence of its code out of the script and frees its
-    ''' slot, so the next dialog that looks for a hidden label takes it again.
-    ''' </summary>
+    'DoLoop gives Base back on every way it closes.
+    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click, ToolStripButton10.Click
+        Me.Enabled = False
+        DoLoop.Show()
+    End Sub
+
     Private Sub Step_Click(sender As Object, e As EventArgs) Handles Label1.Click, Label2.Click, Label3.Click, Label4.Click, Label5.Click, Label6.Click, Label7.Click, Label8.Click, Label9.Click, Label10.Click, Label11.Click, Label12.Click,
             Label13.Click, Label14.Click, Label15.Click, Label16.Click, Label17.Click, Label18.Click, Label19.Click, Label20.Click, Label21.Click, Label22.Click, Label23.Click, Label24.Click,
             Label25.Click, Label26.Click, Label27.Click, Label28.Click, Label29.Click, Label30.Click, Label31.Click, Label32.Click, Label33.Click, Label34.Click, Label35.Click, Label36.Click,
@@ -84,11 +87,17 @@ Public Class Base
             Label49.Click, Label50.Click, Label51.Click, Label52.Click, Label53.Click, Label54.Click, Label55.Click, Label56.Click, Label57.Click, Label58.Click, Label59.Click, Label60.Click,
             Label61.Click, Label62.Click, Label63.Click, Label64.Click, Label65.Click, Label66.Click, Label67.Click, Label68.Click, Label69.Click, Label70.Click, Label71.Click, Label72.Click,
             Label73.Click, Label74.Click, Label75.Click, Label76.Click, Label77.Click, Label78.Click, Label79.Click, Label80.Click, Label81.Click, Label82.Click, Label83.Click, Label84.Click
-        Dim stepLabel As Label = CType(sender, Label)
-        Dim code As Label = CType(Data1.Controls(stepLabel.Name), Label)
-        Dim at As Integer = RichTextBox1.Text.IndexOf(code.Text)
+        RemoveStep(CType(sender, Label), CType(Data1.Controls(CType(sender, Label).Name), Label), RichTextBox1)
+    End Sub
+
+    ''' <summary>
+    ''' A click on a step takes the first occurrence of its code out of the script and frees its
+    ''' slot, so the next dialog that looks for a hidden label takes it again. DoLoop's steps use it too.
+    ''' </summary>
+    Friend Shared Sub RemoveStep(stepLabel As Label, code As Label, script As RichTextBox)
+        Dim at As Integer = script.Text.IndexOf(code.Text)
         If at >= 0 Then
-            RichTextBox1.Text = RichTextBox1.Text.Remove(at, code.Text.Length)
+            script.Text = script.Text.Remove(at, code.Text.Length)
         End If
         stepLabel.Visible = False
         stepLabel.Enabled = False

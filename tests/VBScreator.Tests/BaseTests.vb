@@ -67,9 +67,11 @@ Public Class ClosingTests
                 Forms.Base.Dispose()
                 Forms.data2.Hide()
                 Forms.Data1.Hide()
+                Forms.DataLoop.Hide()
                 ShowBase()
                 Assert.True(Forms.data2.Visible)
                 Assert.True(Forms.Data1.Visible)
+                Assert.True(Forms.DataLoop.Visible)
             End Sub)
     End Sub
 End Class
