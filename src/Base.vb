@@ -105,12 +105,16 @@ Public Class Base
         code.Text = "Non inscrit"
     End Sub
 
-    'The project's file, data2.Label2\data2.Label3, follows the editor.
+    'The project's file, data2.Label2\data2.Label3, follows the editor. A failed write is tried
+    'again on the next tick.
     Private Sub Gen_Tick(sender As Object, e As EventArgs) Handles Gen.Tick
-        If RichTextBox1.Text <> data2.Save.Text Then
-            File.WriteAllText(data2.Label2.Text & "\" & data2.Label3.Text, RichTextBox1.Text)
-            data2.Save.Text = RichTextBox1.Text
-        End If
+        Try
+            If RichTextBox1.Text <> data2.Save.Text Then
+                File.WriteAllText(data2.Label2.Text & "\" & data2.Label3.Text, RichTextBox1.Text)
+                data2.Save.Text = RichTextBox1.Text
+            End If
+        Catch
+        End Try
     End Sub
 
     'Clears NewProj's status message.
@@ -121,12 +125,15 @@ Public Class Base
 
     ''' <summary>
     ''' Banniere, hidden, is the main form, so the program ends when this window closes. With
-    ''' min.txt "yes" a user's close only hides it; NotifyIcon1 brings it back.
+    ''' min.txt "yes" a user's close only hides it; NotifyIcon1 brings it back. Otherwise the
+    ''' icon is hidden here, while the display is still there (Quitter closes through this too).
     ''' </summary>
     Private Sub Base_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If e.CloseReason = CloseReason.UserClosing AndAlso File.Exists("min.txt") AndAlso My.Computer.FileSystem.ReadAllText("min.txt") = "yes" Then
             e.Cancel = True
             Me.Hide()
+        Else
+            NotifyIcon1.Visible = False
         End If
     End Sub
 

@@ -433,7 +433,7 @@ Public Class KeyboardKeys
                 ElseIf ComboBox3.Text = "F6" Then
                     textadd = vbNewLine + "Set wshShell = wscript.CreateObject(" + ChrW(34) + "WScript.Shell" + ChrW(34) + ")" + vbNewLine + "wshshell.sendkeys " + ChrW(34) + "{F6}" + ChrW(34) + vbNewLine
                 ElseIf ComboBox3.Text = "F7" Then
-                    textadd = vbNewLine + "Set wshShell = wscript.CreateObject(" + ChrW(34) + "WScript.Shell" + ChrW(34) + ")" + vbNewLine + "wshshell.sendkeys " + ChrW(34) + "{F7}" + ChrW(34)
+                    textadd = vbNewLine + "Set wshShell = wscript.CreateObject(" + ChrW(34) + "WScript.Shell" + ChrW(34) + ")" + vbNewLine + "wshshell.sendkeys " + ChrW(34) + "{F7}" + ChrW(34) + vbNewLine
                 ElseIf ComboBox3.Text = "F8" Then
                     textadd = vbNewLine + "Set wshShell = wscript.CreateObject(" + ChrW(34) + "WScript.Shell" + ChrW(34) + ")" + vbNewLine + "wshshell.sendkeys " + ChrW(34) + "{F8}" + ChrW(34) + vbNewLine
                 ElseIf ComboBox3.Text = "F9" Then

@@ -462,7 +462,8 @@ Public Class LoopKeys
                         vbNewLine & _
                         "Set wshShell = wscript.CreateObject(" & """" & "WScript.Shell" & """" & ")" & _
                         vbNewLine & _
-                        "wshshell.sendkeys " & """" & "P" & """"
+                        "wshshell.sendkeys " & """" & "P" & """" & _
+                        vbNewLine
 
                 ElseIf ComboBox1.Text = "Q" Then
                     codeText = DoLoop.RichTextBox1.Text
@@ -542,7 +543,8 @@ Public Class LoopKeys
                         vbNewLine & _
                         "Set wshShell = wscript.CreateObject(" & """" & "WScript.Shell" & """" & ")" & _
                         vbNewLine & _
-                        "wshshell.sendkeys " & """" & "Y" & """"
+                        "wshshell.sendkeys " & """" & "Y" & """" & _
+                        vbNewLine
 
                 ElseIf ComboBox1.Text = "Z" Then
                     codeText = DoLoop.RichTextBox1.Text

@@ -395,8 +395,8 @@ Public Class NewProj
     End Sub
 
     ''' <summary>
-    ''' Creates the project and resets Base for it. The steps run in this order: set the data2
-    ''' placeholders, create the folder (or stop if it exists), create an empty .vbs file, store the
+    ''' Creates the project and resets Base for it. The steps run in this order: create the folder
+    ''' (or stop if it exists), set the data2 placeholders, create an empty .vbs file, store the
     ''' name and path in data2, enable Base, close this dialog and re-enable Base's controls. It
     ''' then resets the editor text and all 84 Base labels, sets the status flags and starts
     ''' Base.Gen. Everything sits inside one Try, so a failure partway through leaves the steps
@@ -407,15 +407,6 @@ Public Class NewProj
         ' There is no rollback, so a folder already created stays on disk even if a later step
         ' throws.
         Try
-            ' These six data2 fields are set to placeholder strings before anything is checked, so
-            ' they still hold these placeholders when the project turns out to exist and the
-            ' method returns below.
-            data2.Label1.Text = "Label1"
-            data2.Label2.Text = "Label2"
-            data2.Label3.Text = "Label3"
-            data2.Save.Text = "Save"
-            data2.Temp.Text = "Temp"
-            data2.Path.Text = "Path"
             ' Refusing an existing folder is the only check against reusing a project location.
             ' With an empty TextBox1, Timer1 produces the Projects folder itself, which gets the
             ' message if that folder exists. An empty or malformed TextBox2 makes CreateDirectory
@@ -430,6 +421,15 @@ Public Class NewProj
                 MessageBox.Show("Ce projet existe déjà. Sélectionner un autre emplacement.", "VBScreator")
                 Return
             End If
+            ' These six data2 fields are set to placeholder strings only once the folder is made,
+            ' so a refused name leaves the open project's name, folder, file and browsed folder
+            ' in place.
+            data2.Label1.Text = "Label1"
+            data2.Label2.Text = "Label2"
+            data2.Label3.Text = "Label3"
+            data2.Save.Text = "Save"
+            data2.Temp.Text = "Temp"
+            data2.Path.Text = "Path"
             ' The script file sits inside the project folder and takes the project name. Example:
             ' name Project3 with folder ...\Projects\Project3 gives
             ' ...\Projects\Project3\Project3.vbs. After browsing to C:\Work, the folder is
@@ -441,7 +441,7 @@ Public Class NewProj
                 File.Create(FileLoc).Dispose()
             End If
             ' From here on data2.Label1 holds the project name and data2.Label2 the project
-            ' folder, replacing the placeholders set at the start. Later steps build Base's title
+            ' folder, replacing the placeholders set above. Later steps build Base's title
             ' and the script file name from data2.Label1.
             data2.Label1.Text = TextBox1.Text
             data2.Label2.Text = TextBox2.Text

@@ -30,14 +30,17 @@ Public Class ClosingTests
     End Sub
 
     <Fact>
-    Public Sub QuitterEndsTheProgramEvenWhenClosingOnlyHides()
+    Public Sub QuitterEndsTheProgramAndHidesTheTrayIconEvenWhenClosingOnlyHides()
         Run(Sub()
                 FreshFolder()
                 Setting("min.txt", "yes")
                 ShowBase()
+                Dim icon = Forms.Base.NotifyIcon1
+                icon.Visible = True
                 Forms.data2.Show()
                 Forms.Base.ToolStripMenuItem3.PerformClick()
                 Assert.True(Pump(Function() Application.OpenForms.Count = 0))
+                Assert.False(icon.Visible)
             End Sub)
     End Sub
 
@@ -47,15 +50,19 @@ Public Class ClosingTests
                 FreshFolder()
                 Setting("min.txt", "yes")
                 ShowBase()
+                Dim icon = Forms.Base.NotifyIcon1
+                icon.Visible = True
                 Forms.data2.Show()
                 Forms.Base.Close()
                 Assert.False(Forms.Base.Visible)
                 Assert.True(Forms.data2.Visible)
+                Assert.True(icon.Visible)
                 GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Forms.Base.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
                 Assert.True(Forms.Base.Visible)
                 Setting("min.txt", "no")
                 Forms.Base.Close()
                 Assert.True(Pump(Function() Application.OpenForms.Count = 0))
+                Assert.False(icon.Visible)
             End Sub)
     End Sub
 

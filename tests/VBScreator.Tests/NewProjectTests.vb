@@ -40,7 +40,7 @@ Public Class NewProjectTests
     End Sub
 
     <Fact>
-    Public Sub NextProjectIsSuggestedAndAnExistingOneIsRefused()
+    Public Sub NextProjectIsSuggestedAndAnExistingOneIsRefusedWhileTheOpenFileFollowsTheEditor()
         Run(Sub()
                 OpenNewProject()
                 Assert.Equal("Project1", Forms.NewProj.TextBox1.Text)
@@ -55,6 +55,14 @@ Public Class NewProjectTests
                 Assert.False(Forms.Base.Enabled)
                 Forms.NewProj.Button3.PerformClick()
                 Assert.True(Forms.Base.Enabled)
+                Dim script = Path.Combine(Projects, "Project1", "Project1.vbs")
+                Forms.Base.RichTextBox1.AppendText("x = 1")
+                Assert.True(Pump(Function() File.ReadAllText(script) = Forms.Base.RichTextBox1.Text))
+                Directory.Delete(Path.Combine(Projects, "Project1"), True)
+                Forms.Base.RichTextBox1.AppendText("2")
+                Pump(Function() False, 1)
+                Directory.CreateDirectory(Path.Combine(Projects, "Project1"))
+                Assert.True(Pump(Function() File.Exists(script) AndAlso File.ReadAllText(script) = Forms.Base.RichTextBox1.Text))
             End Sub)
     End Sub
 

@@ -31,8 +31,6 @@ Public Module Ui
             uiThread.IsBackground = True
             uiThread.SetApartmentState(ApartmentState.STA)
             uiThread.Start()
-            ' Mono's finalizer would hide the main window's tray icon after the X connection is gone.
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(Sub() Forms.Base.Dispose())
         End If
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim()
