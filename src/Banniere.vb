@@ -5,6 +5,7 @@ Public Class Banniere
         Try
             Dim req As Net.WebRequest = Net.WebRequest.Create(URL)
             Dim resp As Net.WebResponse = req.GetResponse()
+            resp.Close()
             Return True
         Catch ex As Exception
             Return False

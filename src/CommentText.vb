@@ -48,8 +48,8 @@ Public Class CommentText
         ' yields a line holding just the apostrophe.
         Dim txt As String = RichTextBox1.Text
         ' A leading apostrophe makes the line a Visual Basic comment, e.g. "loop start" becomes
-        ' "'loop start".
-        txt = "'" & txt
+        ' "'loop start"; each further line gets its own.
+        txt = "'" & Replace(txt, vbLf, vbLf & "'")
 
         ' The current code is read once, before any slot is touched, and the new line is added to
         ' this copy at finish, so everything Base.RichTextBox1 held stays in front of the comment.

@@ -54,12 +54,13 @@ Public Class InputBoxText
         ' Base.RichTextBox1, so reading it here gives the same value as reading it just before the
         ' append at the end.
         Dim ter As String = Base.RichTextBox1.Text
-        Dim titr As String = TextBox1.Text
-        Dim Mesg As String = RichTextBox1.Text
-        Dim defa As String = TextBox2.Text
+        Dim titr As String = ScriptString.Escape(TextBox1.Text)
+        Dim Mesg As String = ScriptString.Escape(RichTextBox1.Text)
+        Dim defa As String = ScriptString.Escape(TextBox2.Text)
         ' Each field is wrapped in double quotes and the three are joined by ", ". Example: title
         ' "Name", question "Who?", default "Bob" gives a newline, then InputBox "Who?", "Name",
-        ' "Bob", then another newline. Field text goes in exactly as typed.
+        ' "Bob", then another newline. Quotes in the fields are doubled and line breaks joined as
+        ' vbCrLf.
         Dim ibms = vbnewline & "InputBox " & """" & Mesg & """" & ", " & """" & titr & """" & ", " & """" & defa & """" & vbnewline
 
         ' A Base label that is hidden counts as a free slot. Slots are tested in order 1 to 84,

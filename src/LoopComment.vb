@@ -39,9 +39,9 @@ Public Class LoopComment
         CodeNom = RichTextBox1.Text
         Dim Affiche As String
         ' vbNewLine is CR+LF, so typing "check counter" gives CRLF, "'check counter", CRLF; the
-        ' leading apostrophe makes it a comment line in the generated script. Empty input still
-        ' produces a line holding only the apostrophe.
-        Affiche = vbNewLine + "'" + CodeNom + vbNewLine
+        ' leading apostrophe makes it a comment line in the generated script, and each further line
+        ' gets its own. Empty input still produces a line holding only the apostrophe.
+        Affiche = vbNewLine + "'" + Replace(CodeNom, vbLf, vbLf & "'") + vbNewLine
         ' The Visible flag is the only marker of a used slot, and slots are tried in order Label1
         ' to Label30. If Label1 and Label2 are visible and Label3 is hidden, the comment lands in
         ' Label3. The DoLoop label shows only the word "Comment", and the DataLoop label with the

@@ -199,7 +199,7 @@ Public Class LoopKeys
     End Sub
 
     ''' <summary>
-    ''' FormClosing runs on every way out: the title-bar close box, Cancel, and the Me.Close calls
+    ''' FormClosing runs on every way out: the title-bar close box, Cancel, and the Me.Close call
     ''' in Apply. Because of that, Choise is never left disabled by this form closing.
     ''' </summary>
     Private Sub LoopKeys_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -363,8 +363,6 @@ Public Class LoopKeys
                         vbNewLine & _
                         "wshshell.sendkeys " & """" & "E" & """" & _
                         vbNewLine
-                    Base.Enabled = True
-                    Me.Close()
 
                 ElseIf ComboBox1.Text = "F" Then
                     codeText = DoLoop.RichTextBox1.Text

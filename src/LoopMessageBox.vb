@@ -27,9 +27,10 @@ Public Class LoopMessageBox
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Title and message are read once here, so every branch below embeds the same values, each
-        ' placed between double quotes in the generated call exactly as typed.
-        Dim Title As String = TextBox1.Text
-        Dim Message As String = RichTextBox1.Text
+        ' placed between double quotes in the generated call with its quotes doubled and its line
+        ' breaks joined as vbCrLf.
+        Dim Title As String = ScriptString.Escape(TextBox1.Text)
+        Dim Message As String = ScriptString.Escape(RichTextBox1.Text)
         ' Snapshot of the loop code taken before anything is appended; the final write sets
         ' DoLoop.RichTextBox1 to this snapshot followed by Vb. The later reassignments of Code in
         ' the branches read the same control, which this handler does not change before the final

@@ -45,8 +45,8 @@ Public Class LoopMusic
     End Sub
 
     ''' <summary>
-    ''' Appliquer button: refuses certain systems, builds a VBScript fragment, claims the first free
-    ''' step slot, and only then appends the fragment to the script.
+    ''' Appliquer button: refuses certain systems and an empty path, builds a VBScript fragment,
+    ''' claims the first free step slot, and only then appends the fragment to the script.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Substring checks on the OS name run in order, and the first match wins. Each refusal
@@ -61,6 +61,8 @@ Public Class LoopMusic
             MessageBox.Show("Windows XP n'est pas compatible avec Play music.", "VBScreator", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Exit Sub
         End If
+        ' With no sound to open, the generated loop would wait for a Stopped state that never comes.
+        If TextBox1.Text = "" Then MessageBox.Show("Insérez une musique.", "VBScreator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
 
         ' The current script text is captured now but only written back after a slot is found. If
         ' all slots are full, the script stays exactly as it was.

@@ -33,10 +33,10 @@ Public Class LoopVoice
         ' Keeps the current script text so the new command can be appended to its end after a slot
         ' is chosen.
         Dim heyla As String = DoLoop.RichTextBox1.Text
-        ' Doubles every double quote so the text can sit inside a quoted string literal in the
-        ' generated script. For example, He said "hi" becomes He said ""hi"", and the literal "He
-        ' said ""hi""" then speaks the original words.
-        Dim heyca As String = Replace(Me.RichTextBox1.Text, Chr(34), Chr(34) & Chr(34))
+        ' Doubles every double quote and joins line breaks as vbCrLf so the text can sit inside a
+        ' quoted string literal in the generated script. For example, He said "hi" becomes He said
+        ' ""hi"", and the literal "He said ""hi""" then speaks the original words.
+        Dim heyca As String = ScriptString.Escape(Me.RichTextBox1.Text)
         Dim code As String
         ' Wraps the command in CRLF on both sides so it always starts on its own line, whatever
         ' the script ends with. For the text Hello, this gives CRLF

@@ -23,11 +23,11 @@ Public Class MessageBoxText
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         'Variables
-        Dim Title As String = TextBox1.Text
-        ' The message is taken exactly as typed and placed between double quotes in the generated
-        ' VBScript with no change. An empty box gives an empty literal, for example MsgBox "",
-        ' vbOKCancel, "Titre".
-        Dim Message As String = RichTextBox1.Text
+        Dim Title As String = ScriptString.Escape(TextBox1.Text)
+        ' The message is placed between double quotes in the generated VBScript, its quotes
+        ' doubled and its line breaks joined as vbCrLf. An empty box gives an empty literal, for
+        ' example MsgBox "", vbOKCancel, "Titre".
+        Dim Message As String = ScriptString.Escape(RichTextBox1.Text)
         ' The editor text is captured before any branch runs and written back only at the end of
         ' this handler, as this snapshot followed by the new line. Every early Exit Sub (an
         ' invalid choice, or all 84 list positions in use) therefore leaves the editor text as it

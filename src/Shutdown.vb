@@ -115,9 +115,10 @@ Public Class Shutdown
             ' Snapshot of the main script taken before the line is built. It is joined with
             ' ShutdownCode only at the end, after a slot has been found.
             Dim RichTextBox1R As String = Base.RichTextBox1.Text
-            ' Read from this dialog's own RichTextBox1, not from Base. It is always empty while
-            ' CheckBox3 is off, because the check-box handler clears it.
-            Dim Message As String = RichTextBox1.Text
+            ' Read from this dialog's own RichTextBox1, not from Base, with its quotes doubled and
+            ' its line breaks joined as vbCrLf. It is always empty while CheckBox3 is off, because
+            ' the check-box handler clears it.
+            Dim Message As String = ScriptString.Escape(RichTextBox1.Text)
             ' Whole seconds from NumericUpDown1, between 0 and the Maximum set in the designer.
             ' With the default of zero decimal places it concatenates as a plain integer: a value
             ' of 30 gives /t 30.
@@ -133,18 +134,17 @@ Public Class Shutdown
             If ComboBox1.Text = "Annuler l'action" Then
 
                 ' Each doubled quote in the VB literal yields one quote, so the emitted VBScript
-                ' is CreateObject("WScript.shell").Run("""shutdown.exe /a"""). Inside VBScript,
-                ' the tripled quotes make the Run argument the whole command wrapped in one pair
-                ' of quotes. The leading and trailing vbCrLf keep the line apart from the text
-                ' already in the main script.
-                ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /a"""""")" & vbCrLf
+                ' is CreateObject("WScript.shell").Run("shutdown.exe /a"): the program name and
+                ' its switches, which the shell splits. The leading and trailing vbCrLf keep the
+                ' line apart from the text already in the main script.
+                ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /a"")" & vbCrLf
 
             End If
 
             ' Three-level choice. CheckBox1 picks the switch family: /sg or /g, which also restart
             ' registered applications, instead of plain /s or /r. CheckBox2 adds /f. A non-empty
-            ' message adds /c followed by the message text. Déconnexion uses /l in every branch,
-            ' so for logoff CheckBox1 changes nothing and only /f and /c vary.
+            ' message adds /c followed by the message text in quotes. Déconnexion uses /l in every
+            ' branch, so for logoff CheckBox1 changes nothing and only /f and /c vary.
             If CheckBox1.Checked = True Then
                 If CheckBox2.Checked = True Then
                     If ComboBox1.Text = "Éteindre" Then
@@ -152,29 +152,29 @@ Public Class Shutdown
                         ' editor yields no /c switch, so the comment switch appears only when
                         ' there is text to show.
                         If RichTextBox1.Text <> "" Then
-                            ' Example: Éteindre, delay 45, both boxes ticked and message Bye gives
-                            ' Run("""shutdown.exe /sg /f /t 45 /c Bye"""). The message is inserted
-                            ' exactly as typed, between /c and the closing quotes.
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /sg /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ' Example: Éteindre, delay 45, both boxes ticked and message Bye bye
+                            ' gives Run("shutdown.exe /sg /f /t 45 /c ""Bye bye"""). The message
+                            ' stands between the doubled quotes after /c, so it is one argument.
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /sg /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /sg /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /sg /f /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Redémarrer" Then
                         If RichTextBox1.Text <> "" Then
                             ' With CheckBox1, restart uses /g rather than /r. For example, delay
-                            ' 60 and message Maj produce shutdown.exe /g /f /t 60 /c Maj.
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /g /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ' 60 and message Maj produce shutdown.exe /g /f /t 60 /c "Maj".
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /g /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /g /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /g /f /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Déconnexion" Then
                         If RichTextBox1.Text <> "" Then
                             ' The same strings are produced for logoff at the matching lines of
                             ' the CheckBox1-off branch, so ticking CheckBox1 makes no difference
                             ' to the output here.
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /f /t " & Time & """)" & vbCrLf
                         End If
                     End If
                 Else
@@ -182,21 +182,21 @@ Public Class Shutdown
                     ' the /f switch.
                     If ComboBox1.Text = "Éteindre" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /sg /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /sg /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /sg /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /sg /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Redémarrer" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /g /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /g /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /g /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /g /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Déconnexion" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /t " & Time & """)" & vbCrLf
                         End If
                     End If
                 End If
@@ -206,44 +206,44 @@ Public Class Shutdown
                 If CheckBox2.Checked = True Then
                     If ComboBox1.Text = "Éteindre" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /s /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /s /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /s /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /s /f /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Redémarrer" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /r /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /r /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /r /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /r /f /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Déconnexion" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /f /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /f /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /f /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /f /t " & Time & """)" & vbCrLf
                         End If
                     End If
                 Else
                     If ComboBox1.Text = "Éteindre" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /s /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /s /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
                             ' Base case with nothing ticked: Éteindre, delay 0 and no message give
                             ' shutdown.exe /s /t 0, which shuts down at once when the generated
                             ' script runs.
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /s /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /s /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Redémarrer" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /r /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /r /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /r /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /r /t " & Time & """)" & vbCrLf
                         End If
                     ElseIf ComboBox1.Text = "Déconnexion" Then
                         If RichTextBox1.Text <> "" Then
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /t " & Time & " /c " & Message & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /t " & Time & " /c """"" & Message & """"""")" & vbCrLf
                         Else
-                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /l /t " & Time & """"""")" & vbCrLf
+                            ShutdownCode = vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /l /t " & Time & """)" & vbCrLf
                         End If
                     End If
                 End If

@@ -53,9 +53,9 @@ Public Class VoiceTalk
         ' Captured before any label changes. It is written back, with the new line appended, only
         ' if a free slot is found.
         Dim absurd As String = Base.RichTextBox1.Text
-        ' Used as typed: an empty box still gives a Speak call with an empty string and still
-        ' takes a slot.
-        Dim test As String = RichTextBox1.Text
+        ' Quotes doubled and line breaks joined as vbCrLf: an empty box still gives a Speak call
+        ' with an empty string and still takes a slot.
+        Dim test As String = ScriptString.Escape(RichTextBox1.Text)
         ' For the input Hello this gives a CR LF pair, then
         ' CreateObject("SAPI.SpVoice").Speak("Hello"), then another CR LF. Each doubled quote
         ' inside the literal yields one quote character. The leading and trailing line breaks keep

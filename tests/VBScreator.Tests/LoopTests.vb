@@ -21,6 +21,7 @@ Public Class LoopTests
         Assert.Equal(caption, slot.Text)
         Assert.Equal(line, Forms.DataLoop.Controls(slot.Name).Text)
         Assert.True(Forms.DoLoop.Enabled)
+        Assert.False(Forms.Base.Enabled)
         Assert.False(Forms.Choise.Visible)
         Assert.False(dialog().Visible)
     End Sub
@@ -39,9 +40,9 @@ Public Class LoopTests
         AddOneStep("MessageBox", Function() Forms.LoopMessageBox,
                    Sub()
                        Forms.LoopMessageBox.TextBox1.Text = "Titre"
-                       Forms.LoopMessageBox.RichTextBox1.Text = "Encore?"
+                       Forms.LoopMessageBox.RichTextBox1.Text = "Encore" & vbLf & "un ""tour""?"
                        Forms.LoopMessageBox.ComboBox2.Text = "OK et Cancel"
-                   End Sub, "MessageBox", vbCrLf & "MsgBox ""Encore?"", vbOKCancel, ""Titre""" & vbCrLf)
+                   End Sub, "MessageBox", vbCrLf & "MsgBox ""Encore"" & vbCrLf & ""un """"tour""""?"", vbOKCancel, ""Titre""" & vbCrLf)
     End Sub
 
     <Fact>
@@ -49,9 +50,9 @@ Public Class LoopTests
         AddOneStep("InputBox", Function() Forms.LoopInputBox,
                    Sub()
                        Forms.LoopInputBox.TextBox1.Text = "Titre"
-                       Forms.LoopInputBox.RichTextBox1.Text = "Nom?"
+                       Forms.LoopInputBox.RichTextBox1.Text = "Ton ""nom""" & vbLf & "?"
                        Forms.LoopInputBox.TextBox2.Text = "Jean"
-                   End Sub, "InputBox", vbNewLine & "InputBox ""Nom?"", ""Titre"", ""Jean""" & vbNewLine)
+                   End Sub, "InputBox", vbNewLine & "InputBox ""Ton """"nom"""""" & vbCrLf & ""?"", ""Titre"", ""Jean""" & vbNewLine)
     End Sub
 
     <Fact>
@@ -62,19 +63,19 @@ Public Class LoopTests
 
     <Fact>
     Public Sub KeysStep()
-        AddOneStep("Keyboard keys", Function() Forms.LoopKeys, Sub() Forms.LoopKeys.ComboBox1.Text = "A", "Keyboard keys",
-                   vbNewLine & "Set wshShell = wscript.CreateObject(""WScript.Shell"")" & vbNewLine & "wshshell.sendkeys ""A""" & vbNewLine)
+        AddOneStep("Keyboard keys", Function() Forms.LoopKeys, Sub() Forms.LoopKeys.ComboBox1.Text = "E", "Keyboard keys",
+                   vbNewLine & "Set wshShell = wscript.CreateObject(""WScript.Shell"")" & vbNewLine & "wshshell.sendkeys ""E""" & vbNewLine)
     End Sub
 
     <Fact>
     Public Sub CommentStep()
-        AddOneStep("Comment", Function() Forms.LoopComment, Sub() Forms.LoopComment.RichTextBox1.Text = "tour", "Comment", vbNewLine & "'tour" & vbNewLine)
+        AddOneStep("Comment", Function() Forms.LoopComment, Sub() Forms.LoopComment.RichTextBox1.Text = "tour" & vbLf & "suite", "Comment", vbNewLine & "'tour" & vbLf & "'suite" & vbNewLine)
     End Sub
 
     <Fact>
     Public Sub TalkStep()
-        AddOneStep("Talk", Function() Forms.LoopVoice, Sub() Forms.LoopVoice.RichTextBox1.Text = "Dit ""oui""", "Talk",
-                   vbCrLf & "CreateObject(""SAPI.SpVoice"").Speak(""Dit """"oui"""""")" & vbCrLf)
+        AddOneStep("Talk", Function() Forms.LoopVoice, Sub() Forms.LoopVoice.RichTextBox1.Text = "Dit ""oui""" & vbLf & "non", "Talk",
+                   vbCrLf & "CreateObject(""SAPI.SpVoice"").Speak(""Dit """"oui"""""" & vbCrLf & ""non"")" & vbCrLf)
     End Sub
 
     <Fact>
@@ -163,6 +164,7 @@ Public Class LoopTests
                 Next
                 Forms.LoopStart.TextBox1.Text = "calc.exe"
                 Forms.LoopKeys.ComboBox1.Text = "A"
+                Forms.LoopMusic.TextBox1.Text = "C:\a.mp3"
                 For Each entry In Dialogs()
                     Open(entry.Choice)
                     Assert.Equal("VBScreator: La place limite à été atteint pour l'interface graphique. Vous pouvez toujours utilisez le code.",
@@ -192,6 +194,7 @@ Public Class LoopTests
                 Forms.LoopStart.Close()
                 Open("Play music")
                 Assert.Equal("VBScreator: Insérez une musique.", Answer(Sub() Forms.LoopMusic.Button3.PerformClick()))
+                Assert.Equal("VBScreator: Insérez une musique.", Answer(Sub() Forms.LoopMusic.Button1.PerformClick()))
                 Forms.LoopMusic.Close()
                 Assert.Equal("Do", Forms.DoLoop.RichTextBox1.Text)
                 Forms.DoLoop.Close()

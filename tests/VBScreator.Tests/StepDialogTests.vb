@@ -22,11 +22,11 @@ Public Class StepDialogTests
     Public Sub MessageBoxStep()
         Run(Sub() Apply(Forms.Base.ToolStripButton1, Function() Forms.MessageBoxText,
                         Sub()
-                            Forms.MessageBoxText.TextBox1.Text = "Titre"
-                            Forms.MessageBoxText.RichTextBox1.Text = "Bonjour"
+                            Forms.MessageBoxText.TextBox1.Text = "Titre ""A"""
+                            Forms.MessageBoxText.RichTextBox1.Text = "Il dit ""oui""" & vbLf & "fin"
                             Forms.MessageBoxText.ComboBox1.Text = "Un X (pour erreur fatale)"
                             Forms.MessageBoxText.ComboBox2.Text = "Yes et No"
-                        End Sub, "MessageBox", vbNewLine & "MsgBox ""Bonjour"", vbYesNo+vbCritical, ""Titre""" & vbNewLine))
+                        End Sub, "MessageBox", vbNewLine & "MsgBox ""Il dit """"oui"""""" & vbCrLf & ""fin"", vbYesNo+vbCritical, ""Titre """"A""""""" & vbNewLine))
     End Sub
 
     <Fact>
@@ -34,9 +34,9 @@ Public Class StepDialogTests
         Run(Sub() Apply(Forms.Base.ToolStripMenuItem5, Function() Forms.InputBoxText,
                         Sub()
                             Forms.InputBoxText.TextBox1.Text = "Titre"
-                            Forms.InputBoxText.RichTextBox1.Text = "Nom?"
-                            Forms.InputBoxText.TextBox2.Text = "Jean"
-                        End Sub, "InputBox", vbNewLine & "InputBox ""Nom?"", ""Titre"", ""Jean""" & vbNewLine))
+                            Forms.InputBoxText.RichTextBox1.Text = "Nom" & vbLf & "complet?"
+                            Forms.InputBoxText.TextBox2.Text = "Jean ""J"""
+                        End Sub, "InputBox", vbNewLine & "InputBox ""Nom"" & vbCrLf & ""complet?"", ""Titre"", ""Jean """"J""""""" & vbNewLine))
     End Sub
 
     <Fact>
@@ -54,7 +54,9 @@ Public Class StepDialogTests
                         Sub()
                             Forms.Shutdown.ComboBox1.Text = "Redémarrer"
                             Forms.Shutdown.NumericUpDown1.Value = 30
-                        End Sub, "Shutdown", vbCrLf & "CreateObject(""WScript.shell"").Run(""""""shutdown.exe /r /t 30"""""")" & vbCrLf))
+                            Forms.Shutdown.CheckBox3.Checked = True
+                            Forms.Shutdown.RichTextBox1.Text = "A ""bientot"" tous"
+                        End Sub, "Shutdown", vbCrLf & "CreateObject(""WScript.shell"").Run(""shutdown.exe /r /t 30 /c """"A """"bientot"""" tous"""""")" & vbCrLf))
     End Sub
 
     <Fact>
@@ -67,8 +69,8 @@ Public Class StepDialogTests
     <Fact>
     Public Sub TalkStep()
         Run(Sub() Apply(Forms.Base.ToolStripButton9, Function() Forms.VoiceTalk,
-                        Sub() Forms.VoiceTalk.RichTextBox1.Text = "Hello",
-                        "Talk", vbCrLf & "CreateObject(""SAPI.SpVoice"").Speak(""Hello"")" & vbCrLf))
+                        Sub() Forms.VoiceTalk.RichTextBox1.Text = "Hello ""you""",
+                        "Talk", vbCrLf & "CreateObject(""SAPI.SpVoice"").Speak(""Hello """"you"""""")" & vbCrLf))
     End Sub
 
     <Fact>
@@ -80,7 +82,7 @@ Public Class StepDialogTests
     <Fact>
     Public Sub CommentStep()
         Run(Sub() Apply(Forms.Base.ToolStripMenuItem11, Function() Forms.CommentText,
-                        Sub() Forms.CommentText.RichTextBox1.Text = "note", "Comment", vbNewLine & "'note" & vbNewLine))
+                        Sub() Forms.CommentText.RichTextBox1.Text = "note" & vbLf & "suite", "Comment", vbNewLine & "'note" & vbLf & "'suite" & vbNewLine))
     End Sub
 
     Private Shared Function Dialogs() As (Opener As ToolStripItem, Dialog As Func(Of Form))()
