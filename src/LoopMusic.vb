@@ -76,7 +76,7 @@ Public Class LoopMusic
         ' to end. Embedded quotes are doubled for VBScript: C:\a"b.mp3 becomes "C:\a""b.mp3". The
         ' leading and trailing newlines keep it apart from neighbouring fragments.
         Dim totest As String = vbNewLine & "Dim oPlayer" & vbNewLine & "Set oPlayer = CreateObject(""WMPlayer.OCX"")" & vbNewLine & _
-                       "oPlayer.URL = """ & cheminsong.Replace("""", """""") & """" & vbNewLine & "oPlayer.controls.play " & vbNewLine & "While oPlayer.playState <> 1 ' 1 = Stopped" & vbNewLine & _
+                       "oPlayer.URL = """ & ScriptString.Escape(cheminsong) & """" & vbNewLine & "oPlayer.controls.play " & vbNewLine & "While oPlayer.playState <> 1 ' 1 = Stopped" & vbNewLine & _
                        "  WScript.Sleep 100" & vbNewLine & "Wend" & vbNewLine & "oPlayer.close" & vbNewLine
 
         ' Slot search: the first hidden label among DoLoop.Label1 to Label30 becomes the visible
