@@ -86,10 +86,10 @@ Public Class Banniere
 
             End Try
             If CheckAdress("https://www.google.com/") = True Then
-            Base.Clebontrucamodifier.Image = My.Resources._257_10
+            Base.ConnectionIcon.Image = My.Resources.Online
             Base.ToolStripStatusLabel3.Text = "Internet"
             Else
-                Base.Clebontrucamodifier.Image = My.Resources._16_10
+                Base.ConnectionIcon.Image = My.Resources.Offline
                 Base.ToolStripStatusLabel3.Text = "Hors ligne"
             End If
 
@@ -123,7 +123,7 @@ Public Class Banniere
             readstate = My.Computer.FileSystem.ReadAllText("theme.txt")
 
             If readstate = "Default" Then
-                Base.BackgroundImage = My.Resources.devenv_5dk8Age9gy
+                Base.BackgroundImage = My.Resources.DefaultBackground
                 Base.Panel1.BackColor = Color.Gray
                 System.IO.File.WriteAllText("theme.txt", "Default")
 
@@ -197,7 +197,7 @@ Public Class Banniere
                 Base.Panel1.BackColor = Color.Transparent
                 System.IO.File.WriteAllText("theme.txt", "Winter")
             Else
-                Base.BackgroundImage = My.Resources.devenv_5dk8Age9gy
+                Base.BackgroundImage = My.Resources.DefaultBackground
                 Base.Panel1.BackColor = Color.Gray
                 System.IO.File.WriteAllText("theme.txt", "Default")
             End If

@@ -48,7 +48,7 @@ Partial Class Base
         Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton10 = New System.Windows.Forms.ToolStripButton()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.Clebontrucamodifier = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ConnectionIcon = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel3 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -298,17 +298,17 @@ Partial Class Base
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Clebontrucamodifier, Me.ToolStripStatusLabel3})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConnectionIcon, Me.ToolStripStatusLabel3})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 528)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(800, 22)
         Me.StatusStrip1.TabIndex = 2
         Me.StatusStrip1.Text = "StatusStrip1"
         '
-        'Clebontrucamodifier
+        'ConnectionIcon
         '
-        Me.Clebontrucamodifier.Name = "Clebontrucamodifier"
-        Me.Clebontrucamodifier.Size = New System.Drawing.Size(16, 17)
+        Me.ConnectionIcon.Name = "ConnectionIcon"
+        Me.ConnectionIcon.Size = New System.Drawing.Size(16, 17)
         '
         'ToolStripStatusLabel3
         '
@@ -1352,7 +1352,7 @@ Partial Class Base
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents Clebontrucamodifier As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ConnectionIcon As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -46,7 +46,7 @@ Public Class Settings
         If ComboBox1.Text = "Default" Then
             ' Default gives Panel1 a gray fill. Every picture theme uses Transparent instead, so
             ' the form's background image shows behind the panel.
-            Base.BackgroundImage = My.Resources.devenv_5dk8Age9gy
+            Base.BackgroundImage = My.Resources.DefaultBackground
             Base.Panel1.BackColor = Color.Gray
             File.WriteAllText("theme.txt", "Default")
         ElseIf ComboBox1.Text = "Aurora Borealis" Then
@@ -108,7 +108,7 @@ Public Class Settings
             Base.Panel1.BackColor = Color.Transparent
             File.WriteAllText("theme.txt", "Winter")
         Else
-            Base.BackgroundImage = My.Resources.devenv_5dk8Age9gy
+            Base.BackgroundImage = My.Resources.DefaultBackground
             Base.Panel1.BackColor = Color.Gray
             File.WriteAllText("theme.txt", "Default")
         End If

@@ -23,9 +23,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property devenv_5dk8Age9gy() As System.Drawing.Bitmap
+        Friend ReadOnly Property DefaultBackground() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("devenv_5dk8Age9gy"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("DefaultBackground"), System.Drawing.Bitmap)
             End Get
         End Property
 
@@ -113,15 +113,15 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property _257_10() As System.Drawing.Bitmap
+        Friend ReadOnly Property Online() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_257_10"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Online"), System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _16_10() As System.Drawing.Bitmap
+        Friend ReadOnly Property Offline() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_16_10"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Offline"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module

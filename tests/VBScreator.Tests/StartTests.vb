@@ -8,7 +8,7 @@ Public Class StartTests
                 Assert.Equal(Color.Gray, Forms.Base.Panel1.BackColor)
                 Assert.NotNull(Forms.Base.BackgroundImage)
                 Assert.Equal("Hors ligne", Forms.Base.ToolStripStatusLabel3.Text)
-                Assert.NotNull(Forms.Base.Clebontrucamodifier.Image)
+                Assert.NotNull(Forms.Base.ConnectionIcon.Image)
                 Assert.True(Forms.Base.NotifyIcon1.Visible)
                 Assert.Equal("Default", File.ReadAllText(Path.Combine(folder, "theme.txt")))
                 Assert.Equal("no", File.ReadAllText(Path.Combine(folder, "debug.txt")))
