@@ -42,7 +42,7 @@ Public Class CommentText
     ''' shown and nothing else changes.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim codeadd As String
+        Dim currentText As String
         Dim code As String
         ' The text is taken as typed, with no trimming and no check for an empty box; an empty box
         ' yields a line holding just the apostrophe.
@@ -53,7 +53,7 @@ Public Class CommentText
 
         ' The current code is read once, before any slot is touched, and the new line is added to
         ' this copy at finish, so everything Base.RichTextBox1 held stays in front of the comment.
-        codeadd = Base.RichTextBox1.Text
+        currentText = Base.RichTextBox1.Text
         ' Wrapping in vbNewLine (carriage return plus line feed) puts the comment on its own line
         ' even when the existing code does not end with a line break. For example, "Dim a" plus
         ' "'note" gives "Dim a", CRLF, "'note", CRLF. The same string is stored in Data1, so the
@@ -683,7 +683,7 @@ Public Class CommentText
 finish:
         ' Joins the copy taken before the scan with the new line. For example, an empty code box
         ' plus "'note" gives CRLF, "'note", CRLF, which is text that starts with a line break.
-        Base.RichTextBox1.Text = codeadd + code
+        Base.RichTextBox1.Text = currentText + code
         ' Enabling Base before Close lets it take focus back when the dialog goes away;
         ' FormClosing sets the same value again.
         Base.Enabled = True

@@ -53,7 +53,7 @@ Public Class InputBoxText
         ' Snapshot of the script text before this entry. No branch below changes
         ' Base.RichTextBox1, so reading it here gives the same value as reading it just before the
         ' append at the end.
-        Dim ter As String = Base.RichTextBox1.Text
+        Dim currentText As String = Base.RichTextBox1.Text
         Dim titr As String = ScriptString.Escape(TextBox1.Text)
         Dim Mesg As String = ScriptString.Escape(RichTextBox1.Text)
         Dim defa As String = ScriptString.Escape(TextBox2.Text)
@@ -598,7 +598,7 @@ Public Class InputBoxText
         ' together. The line starts and ends with a newline, so two consecutive entries come out
         ' separated by one blank line. Example: "A" followed by X and then Y gives A, X, an empty
         ' line, Y.
-        Base.RichTextBox1.Text = ter & ibms
+        Base.RichTextBox1.Text = currentText & ibms
         ' Set before Close so the main window is usable as soon as this form goes away.
         ' FormClosing repeats the same assignment.
         Base.Enabled = True

@@ -39,7 +39,7 @@ Public Class LoopMusic
     ''' Appliquer. A preview never keeps playing after the dialog is gone, and Choise is always
     ''' re-enabled.
     ''' </summary>
-    Private Sub PlayMusic_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub LoopMusic_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         My.Computer.Audio.Stop()
         Choise.Enabled = True
     End Sub

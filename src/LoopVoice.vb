@@ -32,16 +32,16 @@ Public Class LoopVoice
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Keeps the current script text so the new command can be appended to its end after a slot
         ' is chosen.
-        Dim heyla As String = DoLoop.RichTextBox1.Text
+        Dim currentText As String = DoLoop.RichTextBox1.Text
         ' Doubles every double quote and joins line breaks as vbCrLf so the text can sit inside a
         ' quoted string literal in the generated script. For example, He said "hi" becomes He said
         ' ""hi"", and the literal "He said ""hi""" then speaks the original words.
-        Dim heyca As String = ScriptString.Escape(Me.RichTextBox1.Text)
+        Dim speech As String = ScriptString.Escape(Me.RichTextBox1.Text)
         Dim code As String
         ' Wraps the command in CRLF on both sides so it always starts on its own line, whatever
         ' the script ends with. For the text Hello, this gives CRLF
         ' CreateObject("SAPI.SpVoice").Speak("Hello") CRLF.
-        code = vbCrLf & "CreateObject(" & chr(34) & "SAPI.SpVoice" & Chr(34) & ").Speak(" & Chr(34) & heyca & Chr(34) & ")" & vbCrLf
+        code = vbCrLf & "CreateObject(" & Chr(34) & "SAPI.SpVoice" & Chr(34) & ").Speak(" & Chr(34) & speech & Chr(34) & ")" & vbCrLf
         ' The first hidden label in DoLoop marks the free slot, and the chain tests Label1 through
         ' Label30 in that order. If Label1 to Label3 are visible, the new step goes into Label4. A
         ' lower label that is hidden again later is reused before any higher one.
@@ -207,7 +207,7 @@ Public Class LoopVoice
         End If
         ' Appends the command only after a slot has been taken, so the slot list and the script
         ' stay in step.
-        DoLoop.RichTextBox1.Text = heyla & code
+        DoLoop.RichTextBox1.Text = currentText & code
         ' Re-enables the script form before the selection form and this dialog close.
         DoLoop.Enabled = True
         Choise.Enabled = True

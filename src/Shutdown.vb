@@ -114,7 +114,7 @@ Public Class Shutdown
         Else
             ' Snapshot of the main script taken before the line is built. It is joined with
             ' ShutdownCode only at the end, after a slot has been found.
-            Dim RichTextBox1R As String = Base.RichTextBox1.Text
+            Dim currentText As String = Base.RichTextBox1.Text
             ' Read from this dialog's own RichTextBox1, not from Base, with its quotes doubled and
             ' its line breaks joined as vbCrLf. It is always empty while CheckBox3 is off, because
             ' the check-box handler clears it.
@@ -689,7 +689,7 @@ Public Class Shutdown
             ' Appends to the snapshot taken at the start. Because each generated line starts and
             ' ends with vbCrLf, two successive additions give the old text, CRLF, line one, CRLF,
             ' CRLF, line two, CRLF, leaving a blank line between entries.
-            Base.RichTextBox1.Text = RichTextBox1R & ShutdownCode
+            Base.RichTextBox1.Text = currentText & ShutdownCode
             ' Set before Close so Base takes input again. The FormClosing handler raised by Close
             ' sets it once more.
             Base.Enabled = True
