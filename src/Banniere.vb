@@ -15,30 +15,18 @@ Public Class Banniere
         Try
 
 
-            Dim checkfile2 As String
-            checkfile2 = "lang.txt"
-            If Not System.IO.File.Exists(checkfile2) Then
-                System.IO.File.Create(checkfile2).Dispose()
+            If Not System.IO.File.Exists("lang.txt") Then
+                System.IO.File.Create("lang.txt").Dispose()
                 System.IO.File.WriteAllText("lang.txt", "French (Français)")
             End If
 
-            My.Computer.Info.OSFullName.Contains("2003")
-            My.Computer.Info.OSFullName.Contains("XP")
-
-            Dim mode As String
-            mode = "debug.txt"
-
-            If Not System.IO.File.Exists(mode) Then
-                System.IO.File.Create(mode).Dispose()
+            If Not System.IO.File.Exists("debug.txt") Then
+                System.IO.File.Create("debug.txt").Dispose()
                 System.IO.File.WriteAllText("debug.txt", "no")
             End If
 
-
-            Dim temp As String
-            temp = "temp.txt"
-
-            If Not System.IO.File.Exists(temp) Then
-                System.IO.File.Create(temp).Dispose()
+            If Not System.IO.File.Exists("temp.txt") Then
+                System.IO.File.Create("temp.txt").Dispose()
                 System.IO.File.WriteAllText("temp.txt", "no")
             End If
             If CheckAdress("https://www.google.com/") AndAlso Not CheckAdress("https://version-check.example/") Then
@@ -70,7 +58,7 @@ Public Class Banniere
 
             Label4.Text = "10%"
             Label5.Text = "Préparation..."
-            ProgressBar1.Value = ("10")
+            ProgressBar1.Value = 10
             Label4.Text = "10%"
             Try
                 Dim mydocuments As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\VBScreator"
@@ -108,14 +96,11 @@ Public Class Banniere
 
             Label4.Text = "20%"
             Label5.Text = "Chargement de : Interface"
-            ProgressBar1.Value = ("20")
+            ProgressBar1.Value = 20
             Label4.Text = "20%"
 
-            Dim checkfile As String
-            checkfile = "theme.txt"
-
-            If Not System.IO.File.Exists(checkfile) Then
-                System.IO.File.Create(checkfile).Dispose()
+            If Not System.IO.File.Exists("theme.txt") Then
+                System.IO.File.Create("theme.txt").Dispose()
                 System.IO.File.WriteAllText("theme.txt", "Default")
             End If
 
@@ -217,14 +202,11 @@ Public Class Banniere
 
             Label4.Text = "25%"
             Label5.Text = "Chargement de : Fonctions"
-            ProgressBar1.Value = ("25")
+            ProgressBar1.Value = 25
             Label4.Text = "25%"
 
-            Dim checkfile3 As String
-            checkfile3 = "theme.txt"
-
-            If Not System.IO.File.Exists(checkfile3) Then
-                System.IO.File.Create(checkfile3).Dispose()
+            If Not System.IO.File.Exists("theme.txt") Then
+                System.IO.File.Create("theme.txt").Dispose()
                 System.IO.File.WriteAllText("theme.txt", "Default")
             End If
 
@@ -242,20 +224,16 @@ Public Class Banniere
 
             Label4.Text = "75%"
             Label5.Text = "Chargement de : Notification"
-            ProgressBar1.Value = ("75")
+            ProgressBar1.Value = 75
             Label4.Text = "75%"
 
-            Dim checkfile4 As String
-            checkfile4 = "debug.txt"
-            If Not System.IO.File.Exists(checkfile4) Then
-                System.IO.File.Create(checkfile4).Dispose()
+            If Not System.IO.File.Exists("debug.txt") Then
+                System.IO.File.Create("debug.txt").Dispose()
                 System.IO.File.WriteAllText("debug.txt", "no")
             End If
 
-            Dim checkfile5 As String
-            checkfile5 = "min.txt"
-            If Not System.IO.File.Exists(checkfile5) Then
-                System.IO.File.Create(checkfile5).Dispose()
+            If Not System.IO.File.Exists("min.txt") Then
+                System.IO.File.Create("min.txt").Dispose()
                 System.IO.File.WriteAllText("min.txt", "no")
             End If
             Timer5.Start()
@@ -273,15 +251,13 @@ Public Class Banniere
 
             Label4.Text = "90%"
             Label5.Text = "Chargement de : Icône de notification"
-            ProgressBar1.Value = ("90")
+            ProgressBar1.Value = 90
             Label4.Text = "90%"
 
             Base.NotifyIcon1.Visible = True
 
-            Dim checkfile6 As String
-            checkfile6 = "tips.txt"
-            If Not System.IO.File.Exists(checkfile6) Then
-                System.IO.File.Create(checkfile6).Dispose()
+            If Not System.IO.File.Exists("tips.txt") Then
+                System.IO.File.Create("tips.txt").Dispose()
                 System.IO.File.WriteAllText("tips.txt", "yes")
             End If
             Timer6.Start()
@@ -295,7 +271,7 @@ Public Class Banniere
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         Label4.Text = "99%"
         Label5.Text = "Finalisation"
-        ProgressBar1.Value = ("99")
+        ProgressBar1.Value = 99
         Label5.Text = "Finalisation"
         Label4.Text = "99%"
         Label5.Text = "Finalisation"
@@ -310,7 +286,7 @@ Public Class Banniere
 
             Label4.Text = "100%"
             Label5.Text = "Terminée!"
-            ProgressBar1.Value = ("100")
+            ProgressBar1.Value = 100
             Label4.Text = "100%"
             Base.Show()
             Timer7.Stop()
