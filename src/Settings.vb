@@ -153,110 +153,54 @@ Public Class Settings
             End If
 
             If ComboBox1.Text = "Aurora Borealis" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Aurora Borealis.jpg"
                 ' For example, "Winter" gives a source of Background\Winter.jpg, relative to the
                 ' current directory, and a destination of the desktop path followed by
                 ' \Winter.jpg.
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Aurora Borealis.jpg"
                 ' A missing source file, a missing Background folder or a write failure on the
                 ' desktop all throw. They land in the Catch below, and the success message is
                 ' skipped.
-                FileCopy(afrom, ato)
+                FileCopy("Background\Aurora Borealis.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Aurora Borealis.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Autumn" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Autumn.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Autumn.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Autumn.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Autumn.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Blass" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Blass.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Blass.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Blass.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Blass.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Bliss" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Bliss.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Bliss.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Bliss.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Bliss.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Crystal" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Crystal.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Crystal.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Crystal.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Crystal.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Montmorency" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Montmorency.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Montmorency.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Montmorency.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Montmorency.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Night" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Night.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Night.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Night.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Night.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Roger Lake" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Roger Lake.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Roger Lake.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Roger Lake.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Roger Lake.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Space" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Space.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Space.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Space.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Space.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Rock" Then
-                Dim afrom As String
-                Dim ato As String
                 ' The file name follows the display name "Rock", not the resource name that Theme
                 ' uses for this theme.
-                afrom = "Background\Rock.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Rock.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Rock.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Rock.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Spring" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Spring.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Spring.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Spring.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Spring.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Summer" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Summer.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Summer.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Summer.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Summer.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Tulip" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Tulip.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Tulip.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Tulip.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Tulip.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             ElseIf ComboBox1.Text = "Winter" Then
-                Dim afrom As String
-                Dim ato As String
-                afrom = "Background\Winter.jpg"
-                ato = My.Computer.FileSystem.SpecialDirectories.Desktop & "\Winter.jpg"
-                FileCopy(afrom, ato)
+                FileCopy("Background\Winter.jpg", My.Computer.FileSystem.SpecialDirectories.Desktop & "\Winter.jpg")
                 MessageBox.Show("Sauvegarde effectuée avec succès.")
             Else
                 ' Unmatched typed text reaches here and gets the same message as Default, although
