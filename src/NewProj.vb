@@ -507,10 +507,9 @@ Public Class NewProj
             ' holds whatever was in RichTextBox1 when the create button was pressed, not the
             ' placeholder line.
             data2.Save.Text = Base.RichTextBox1.Text
-            Dim filenm As String = data2.Label1.Text
             ' data2.Label3 becomes the script file name: Project3 gives Project3.vbs, matching the
             ' file created above.
-            data2.Label3.Text = filenm & ".vbs"
+            data2.Label3.Text = data2.Label1.Text & ".vbs"
             ' Starts Base's own Timer2; what its ticks do with the new project state is decided in
             ' Base.
             Base.Timer2.Start()
@@ -900,20 +899,11 @@ Public Class NewProj
         ' Failures are swallowed so a tick never shows an error; TextBox2 just keeps its previous
         ' value for that tick.
         Try
-            Dim endloc As String
-            Dim mdocs As String
-            Dim code As String
-            Dim url As String
-            ' MyDocuments is read again on every tick rather than being kept in a field.
-            mdocs = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-            ' The relative part ends with a backslash because the concatenation below adds no
-            ' separator before the name.
-            code = "\VBScreator\Projects\"
-            url = TextBox1.Text
-            ' Example: Documents at D:\Docs and name Project3 give
+            ' MyDocuments is read again on every tick rather than being kept in a field. The
+            ' relative part ends with a backslash because the concatenation adds no separator
+            ' before the name. Example: Documents at D:\Docs and name Project3 give
             ' D:\Docs\VBScreator\Projects\Project3, the same folder Load probes.
-            endloc = (mdocs & code & url)
-            TextBox2.Text = endloc
+            TextBox2.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\VBScreator\Projects\" & TextBox1.Text
         Catch ex As Exception
 
         End Try
@@ -925,15 +915,11 @@ Public Class NewProj
     ''' own subfolder named after it. Example: C:\Work and Project3 give C:\Work\Project3.
     ''' </summary>
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
-        Dim tmploc As String
-        Dim fname As String
         ' data2.Temp is where the browsed folder is kept, written by Button2_Click. Because it is
         ' read on every tick, a second browse takes effect without restarting the timer.
-        tmploc = data2.Temp.Text
-        fname = TextBox1.Text
         ' Unlike Timer1_Tick, this handler has no Try; it only reads two Text values and joins
         ' them.
-        TextBox2.Text = (tmploc & "\" & fname)
+        TextBox2.Text = data2.Temp.Text & "\" & TextBox1.Text
     End Sub
 
     ''' <summary>
