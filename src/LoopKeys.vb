@@ -919,12 +919,8 @@ Public Class LoopKeys
                 End If
 
             End If
-            ' codeAdd is an Object copy of the finished snippet. It is what gets stored as the
-            ' Text of the chosen DataLoop label.
-            Dim codeAdd As Object
-            ' From this point the snippet exists in two places. It goes into one DataLoop label
-            ' and is also appended to RichTextBox1 below.
-            codeAdd = code
+            ' The finished snippet goes into one DataLoop label and is also appended to
+            ' RichTextBox1 below.
 
             ' DoLoop.Label1 to Label30 are the visible step list, and DataLoop.Label1 to Label30
             ' hold the code for each step with the same numbers. The ElseIf chain takes the
@@ -939,154 +935,154 @@ Public Class LoopKeys
                 DoLoop.Label1.Text = "Keyboard keys"
                 ' The DataLoop label with the same number as the DoLoop label keeps that step's
                 ' code. A change to the numbering on one form must be matched on the other.
-                DataLoop.Label1.Text = codeAdd
+                DataLoop.Label1.Text = code
             ElseIf DoLoop.Label2.Visible = False Then
                 ' Slot 2 is taken only when Label1 is already visible. Slots therefore fill in
                 ' order, and a hidden label in the middle is reused before any later one.
                 DoLoop.Label2.Visible = True
                 DoLoop.Label2.Enabled = True
                 DoLoop.Label2.Text = "Keyboard keys"
-                DataLoop.Label2.Text = codeAdd
+                DataLoop.Label2.Text = code
             ElseIf DoLoop.Label3.Visible = False Then
                 DoLoop.Label3.Visible = True
                 DoLoop.Label3.Enabled = True
                 DoLoop.Label3.Text = "Keyboard keys"
-                DataLoop.Label3.Text = codeAdd
+                DataLoop.Label3.Text = code
             ElseIf DoLoop.Label4.Visible = False Then
                 DoLoop.Label4.Visible = True
                 DoLoop.Label4.Enabled = True
                 DoLoop.Label4.Text = "Keyboard keys"
-                DataLoop.Label4.Text = codeAdd
+                DataLoop.Label4.Text = code
             ElseIf DoLoop.Label5.Visible = False Then
                 DoLoop.Label5.Visible = True
                 DoLoop.Label5.Enabled = True
                 DoLoop.Label5.Text = "Keyboard keys"
-                DataLoop.Label5.Text = codeAdd
+                DataLoop.Label5.Text = code
             ElseIf DoLoop.Label6.Visible = False Then
                 DoLoop.Label6.Visible = True
                 DoLoop.Label6.Enabled = True
                 DoLoop.Label6.Text = "Keyboard keys"
-                DataLoop.Label6.Text = codeAdd
+                DataLoop.Label6.Text = code
             ElseIf DoLoop.Label7.Visible = False Then
                 DoLoop.Label7.Visible = True
                 DoLoop.Label7.Enabled = True
                 DoLoop.Label7.Text = "Keyboard keys"
-                DataLoop.Label7.Text = codeAdd
+                DataLoop.Label7.Text = code
             ElseIf DoLoop.Label8.Visible = False Then
                 DoLoop.Label8.Visible = True
                 DoLoop.Label8.Enabled = True
                 DoLoop.Label8.Text = "Keyboard keys"
-                DataLoop.Label8.Text = codeAdd
+                DataLoop.Label8.Text = code
             ElseIf DoLoop.Label9.Visible = False Then
                 DoLoop.Label9.Visible = True
                 DoLoop.Label9.Enabled = True
                 DoLoop.Label9.Text = "Keyboard keys"
-                DataLoop.Label9.Text = codeAdd
+                DataLoop.Label9.Text = code
             ElseIf DoLoop.Label10.Visible = False Then
                 DoLoop.Label10.Visible = True
                 DoLoop.Label10.Enabled = True
                 DoLoop.Label10.Text = "Keyboard keys"
-                DataLoop.Label10.Text = codeAdd
+                DataLoop.Label10.Text = code
             ElseIf DoLoop.Label11.Visible = False Then
                 DoLoop.Label11.Visible = True
                 DoLoop.Label11.Enabled = True
                 DoLoop.Label11.Text = "Keyboard keys"
-                DataLoop.Label11.Text = codeAdd
+                DataLoop.Label11.Text = code
             ElseIf DoLoop.Label12.Visible = False Then
                 DoLoop.Label12.Visible = True
                 DoLoop.Label12.Enabled = True
                 DoLoop.Label12.Text = "Keyboard keys"
-                DataLoop.Label12.Text = codeAdd
+                DataLoop.Label12.Text = code
             ElseIf DoLoop.Label13.Visible = False Then
                 DoLoop.Label13.Visible = True
                 DoLoop.Label13.Enabled = True
                 DoLoop.Label13.Text = "Keyboard keys"
-                DataLoop.Label13.Text = codeAdd
+                DataLoop.Label13.Text = code
             ElseIf DoLoop.Label14.Visible = False Then
                 DoLoop.Label14.Visible = True
                 DoLoop.Label14.Enabled = True
                 DoLoop.Label14.Text = "Keyboard keys"
-                DataLoop.Label14.Text = codeAdd
+                DataLoop.Label14.Text = code
             ElseIf DoLoop.Label15.Visible = False Then
                 DoLoop.Label15.Visible = True
                 DoLoop.Label15.Enabled = True
                 DoLoop.Label15.Text = "Keyboard keys"
-                DataLoop.Label15.Text = codeAdd
+                DataLoop.Label15.Text = code
             ElseIf DoLoop.Label16.Visible = False Then
                 DoLoop.Label16.Visible = True
                 DoLoop.Label16.Enabled = True
                 DoLoop.Label16.Text = "Keyboard keys"
-                DataLoop.Label16.Text = codeAdd
+                DataLoop.Label16.Text = code
             ElseIf DoLoop.Label17.Visible = False Then
                 DoLoop.Label17.Visible = True
                 DoLoop.Label17.Enabled = True
                 DoLoop.Label17.Text = "Keyboard keys"
-                DataLoop.Label17.Text = codeAdd
+                DataLoop.Label17.Text = code
             ElseIf DoLoop.Label18.Visible = False Then
                 DoLoop.Label18.Visible = True
                 DoLoop.Label18.Enabled = True
                 DoLoop.Label18.Text = "Keyboard keys"
-                DataLoop.Label18.Text = codeAdd
+                DataLoop.Label18.Text = code
             ElseIf DoLoop.Label19.Visible = False Then
                 DoLoop.Label19.Visible = True
                 DoLoop.Label19.Enabled = True
                 DoLoop.Label19.Text = "Keyboard keys"
-                DataLoop.Label19.Text = codeAdd
+                DataLoop.Label19.Text = code
             ElseIf DoLoop.Label20.Visible = False Then
                 DoLoop.Label20.Visible = True
                 DoLoop.Label20.Enabled = True
                 DoLoop.Label20.Text = "Keyboard keys"
-                DataLoop.Label20.Text = codeAdd
+                DataLoop.Label20.Text = code
             ElseIf DoLoop.Label21.Visible = False Then
                 DoLoop.Label21.Visible = True
                 DoLoop.Label21.Enabled = True
                 DoLoop.Label21.Text = "Keyboard keys"
-                DataLoop.Label21.Text = codeAdd
+                DataLoop.Label21.Text = code
             ElseIf DoLoop.Label22.Visible = False Then
                 DoLoop.Label22.Visible = True
                 DoLoop.Label22.Enabled = True
                 DoLoop.Label22.Text = "Keyboard keys"
-                DataLoop.Label22.Text = codeAdd
+                DataLoop.Label22.Text = code
             ElseIf DoLoop.Label23.Visible = False Then
                 DoLoop.Label23.Visible = True
                 DoLoop.Label23.Enabled = True
                 DoLoop.Label23.Text = "Keyboard keys"
-                DataLoop.Label23.Text = codeAdd
+                DataLoop.Label23.Text = code
             ElseIf DoLoop.Label24.Visible = False Then
                 DoLoop.Label24.Visible = True
                 DoLoop.Label24.Enabled = True
                 DoLoop.Label24.Text = "Keyboard keys"
-                DataLoop.Label24.Text = codeAdd
+                DataLoop.Label24.Text = code
             ElseIf DoLoop.Label25.Visible = False Then
                 DoLoop.Label25.Visible = True
                 DoLoop.Label25.Enabled = True
                 DoLoop.Label25.Text = "Keyboard keys"
-                DataLoop.Label25.Text = codeAdd
+                DataLoop.Label25.Text = code
             ElseIf DoLoop.Label26.Visible = False Then
                 DoLoop.Label26.Visible = True
                 DoLoop.Label26.Enabled = True
                 DoLoop.Label26.Text = "Keyboard keys"
-                DataLoop.Label26.Text = codeAdd
+                DataLoop.Label26.Text = code
             ElseIf DoLoop.Label27.Visible = False Then
                 DoLoop.Label27.Visible = True
                 DoLoop.Label27.Enabled = True
                 DoLoop.Label27.Text = "Keyboard keys"
-                DataLoop.Label27.Text = codeAdd
+                DataLoop.Label27.Text = code
             ElseIf DoLoop.Label28.Visible = False Then
                 DoLoop.Label28.Visible = True
                 DoLoop.Label28.Enabled = True
                 DoLoop.Label28.Text = "Keyboard keys"
-                DataLoop.Label28.Text = codeAdd
+                DataLoop.Label28.Text = code
             ElseIf DoLoop.Label29.Visible = False Then
                 DoLoop.Label29.Visible = True
                 DoLoop.Label29.Enabled = True
                 DoLoop.Label29.Text = "Keyboard keys"
-                DataLoop.Label29.Text = codeAdd
+                DataLoop.Label29.Text = code
             ElseIf DoLoop.Label30.Visible = False Then
                 DoLoop.Label30.Visible = True
                 DoLoop.Label30.Enabled = True
                 DoLoop.Label30.Text = "Keyboard keys"
-                DataLoop.Label30.Text = codeAdd
+                DataLoop.Label30.Text = code
             Else
                 ' All 30 DoLoop labels are already visible. The message says the code can still be
                 ' used.
