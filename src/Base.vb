@@ -92,7 +92,8 @@ Public Class Base
 
     ''' <summary>
     ''' A click on a step takes the first occurrence of its code out of the script and frees its
-    ''' slot, so the next dialog that looks for a hidden label takes it again. DoLoop's steps use it too.
+    ''' slot, so the next dialog that looks for a hidden label takes it again. DoLoop's steps use
+    ''' it too.
     ''' </summary>
     Friend Shared Sub RemoveStep(stepLabel As Label, code As Label, script As RichTextBox)
         Dim at As Integer = script.Text.IndexOf(code.Text)

@@ -53,8 +53,9 @@ Public Class LoopInputBox
         Dim titre As String = ScriptString.Escape(TextBox1.Text)
         Dim msg As String = ScriptString.Escape(RichTextBox1.Text)
         ' The script line is wrapped in line breaks and each value in double quotes, its quotes
-        ' doubled and its line breaks joined as vbCrLf, in prompt, title, default order. For example, title Nom, question Votre nom ? and default Bob give
-        ' InputBox "Votre nom ?", "Nom", "Bob" between two line breaks.
+        ' doubled and its line breaks joined as vbCrLf, in prompt, title, default order. For
+        ' example, title Nom, question Votre nom ? and default Bob give InputBox "Votre nom ?",
+        ' "Nom", "Bob" between two line breaks.
         Dim contenu As String = ScriptString.Escape(TextBox2.Text)
         'Ajoute du texte
         Dim cinputbox As String = vbNewLine & "InputBox """ & msg & """, """ & titre & """, """ & contenu & """" & vbNewLine

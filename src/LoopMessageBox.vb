@@ -205,9 +205,9 @@ Public Class LoopMessageBox
 
         ' This second pass runs after the first chain has set CodeMsgBox, and only for the no-icon
         ' item. It rebuilds the same string for the same button choice, so CodeMsgBox and Code keep
-        ' the values they already held. Any change to the no-icon lines above must be repeated here, or this
-        ' pass overwrites it. Its own invalid-button branch is not reached, because the first pass
-        ' already exited on such text.
+        ' the values they already held. Any change to the no-icon lines above must be repeated
+        ' here, or this pass overwrites it. Its own invalid-button branch is not reached, because
+        ' the first pass already exited on such text.
         If ComboBox1.Text = "Rien (par défaut)" Then
             Code = DoLoop.RichTextBox1.Text
             If ComboBox2.Text = "OK seulement (par défaut)" Then
